@@ -1,0 +1,6 @@
+''' <summary>
+''' No handler needed: btnOk's DialogResult closes the form under ShowDialog.
+''' </summary>
+Public Class frmInfo
+
+End Class
