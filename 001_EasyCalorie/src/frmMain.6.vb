@@ -175,13 +175,13 @@ Partial Public Class frmMain
         ' Val reads only a leading number, so text such as "abc", "0" or a negative value gives 0
         ' or less, and the box is emptied.
         If Val(valHeight1.Text) <= 0 Then
-            valHeight1.Text = Nothing
+            valHeight1.Text = ""
         End If
     End Sub
 
     Private Sub valWeight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valWeight.TextChanged
         If Val(valWeight.Text) <= 0 Then
-            valWeight.Text = Nothing
+            valWeight.Text = ""
         End If
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub valHeight2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valHeight2.TextChanged
         If Val(valHeight2.Text) <= 0 Then
-            valHeight2.Text = Nothing
+            valHeight2.Text = ""
         End If
     End Sub
 
