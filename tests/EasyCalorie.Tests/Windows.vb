@@ -66,6 +66,7 @@ Friend Module Windows
     ''' </summary>
     Public Function Answering(ByVal answer As Func(Of Form, DialogResult), ByVal action As Action) As List(Of String)
         Dim said As New List(Of String)
+        Dim failure As Exception = Nothing
         Dim known As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, _
@@ -76,7 +77,14 @@ Friend Module Windows
                 known.Add(top)
                 Dim text As FieldInfo = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 said.Add(If(text Is Nothing, top.Name, CStr(text.GetValue(top))))
-                top.DialogResult = answer(top)
+                ' A failure here would otherwise stop in Mono's exception dialog; it is closed with the
+                ' window and raised once the action is over.
+                Try
+                    top.DialogResult = answer(top)
+                Catch ex As Exception
+                    failure = ex
+                    top.DialogResult = DialogResult.Cancel
+                End Try
             End Sub
         tmr.Start()
         Try
@@ -84,6 +92,7 @@ Friend Module Windows
         Finally
             tmr.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New InvalidOperationException("Answering a window failed", failure)
         Return said
     End Function
 
