@@ -15,8 +15,8 @@ Partial Public Class frmMain
         Dim sngWorkingAccepted As Single
         Dim sngCarbCalories, sngFatCalories, sngProteinCalories, sngTotalCalories, sngTotalFoodCalories As Single
         Dim sngProteinWeight, sngTotalFoodWeight As Single
-        ' i is the age in whole years, taken as the difference of calendar years only. The month
-        ' and day of birth do not enter it. It feeds the sex label, both BMR equations and the
+        ' i is the age in whole years: the difference of calendar years, less one while this
+        ' year's birthday is still to come. It feeds the sex label, both BMR equations and the
         ' report.
         Dim i As Integer
         Dim sngWeightz As Single
@@ -26,6 +26,9 @@ Partial Public Class frmMain
 
         'Get the User's Age from the DEM DateOfBirth
         i = Year(Today) - Year(valDateofBirth.Value)
+        If DateAdd(DateInterval.Year, i, valDateofBirth.Value.Date) > Today Then
+            i = i - 1
+        End If
 
         'Get the User's Sex from DEM Sex
         If i > 18 And valMale.Checked = True Then

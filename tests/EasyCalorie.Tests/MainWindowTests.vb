@@ -142,6 +142,13 @@ Public Class MainWindowTests
             For Each amount As KeyValuePair(Of String, String) In amounts
                 Assert.Equal(amount.Value, Find(Of Label)(main, amount.Key).Text)
             Next
+            ' A birthday still to come this year counts one year less.
+            Click(main, "btnNext")
+            Click(main, "btnNext")
+            Find(Of DateTimePicker)(main, "valDateofBirth").Value = Today.AddYears(-36).AddDays(1)
+            Click(main, "btnNext")
+            Click(main, "btnNext")
+            Assert.StartsWith("You are a 35 year old man", Find(Of Label)(main, "lblRepTxt1").Text)
         End Using
     End Sub
 
