@@ -123,11 +123,11 @@ Partial Public Class frmMain
         lblBMI.Text = "Your body mass index (BMI) is " & Format(sngBMI, "#,##0.0 ") & strBMI_Cat
 
         'Find Allocated Energy
-        sngSleeping = 0.9 * Convert.ToDouble(valSleepingH.Value) + Convert.ToDouble((valSleepingM.Value / 60))
-        ' Each activity's hours are weighted: sleeping by 0.9, eating by 1.5, inactive time by 1,
+        sngSleeping = 0.9 * (Convert.ToDouble(valSleepingH.Value) + Convert.ToDouble((valSleepingM.Value / 60)))
+        ' Each activity's time is weighted: sleeping by 0.9, eating by 1.5, inactive time by 1,
         ' and the rest by the factor in their combo's SelectedValue. That value must convert to a
         ' number for the multiplications to work.
-        sngEating = 1.5 * Convert.ToDouble(valEatingH.Value) + Convert.ToDouble((valEatingM.Value / 60))
+        sngEating = 1.5 * (Convert.ToDouble(valEatingH.Value) + Convert.ToDouble((valEatingM.Value / 60)))
         sngInactive = valInactiveH.Value + (valInactiveM.Value / 60)
         ' Only these weighted activities, and not sleeping, eating or inactive time, are summed
         ' into sngWorkingAccepted, which picks the activity level below.
