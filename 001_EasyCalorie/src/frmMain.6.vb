@@ -82,12 +82,19 @@ Partial Public Class frmMain
     ''' and increment the way a NumericUpDown does.
     ''' </summary>
     Public Sub UpDownChange(ByVal sender As System.Object)
+        Static blnLowering As Boolean
         If TotalHour() > 24 Then
             ' Undoes the last step that pushed the total past 24. Setting value raises
-            ' ValueChanged again, so this routine runs a second time with the lowered value.
+            ' ValueChanged again, so this routine runs again with the lowered value, and goes on
+            ' lowering while the total is still past 24; only the first call shows the message.
+            Dim blnFirst As Boolean = Not blnLowering
+            blnLowering = True
             sender.value = sender.value - sender.increment
-            MessageBox.Show("Total time can not be higher than 24 hours.", "Total time error", _
-                MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            blnLowering = Not blnFirst
+            If blnFirst Then
+                MessageBox.Show("Total time can not be higher than 24 hours.", "Total time error", _
+                    MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End If
         End If
         ' Hundredths of an hour, so 7.5 h gives 750; with the total held at 24 h the value stays
         ' at or under 2400.
@@ -195,11 +202,13 @@ Partial Public Class frmMain
 
     Private Sub valDateofBirth_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valDateofBirth.Enter
         ' The birth date must be at least 7 years before today. It is recomputed on each entry so
-        ' the limit moves with the current date.
+        ' the limit moves with the current date. Lowering the limit clamps the date, so whether
+        ' the picker was still on today is read first.
+        Dim blnToday As Boolean = (valDateofBirth.Value = Today())
         valDateofBirth.MaxDate = DateAdd(DateInterval.Year, -7, Today)
         ' A picker still on today's date is moved 10 years before the limit, which is 17 years
         ' before today.
-        If valDateofBirth.Value = Today() Then
+        If blnToday Then
             valDateofBirth.Value = DateAdd(DateInterval.Year, -10, valDateofBirth.MaxDate)
         End If
     End Sub
