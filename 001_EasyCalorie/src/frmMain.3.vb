@@ -1083,6 +1083,10 @@ Partial Public Class frmMain
 
             'Show the relevant report
             xForm.ShowDialog()
+            ' A window shown with ShowDialog is only hidden when it closes, so it and its report are
+            ' released here.
+            xForm.Dispose()
+            cryReport.Dispose()
             ' This runs after ShowDialog returns, which re-enables printing once the report window
             ' is closed.
             btnPrint.Enabled = True

@@ -289,6 +289,8 @@ Partial Public Class frmMain
             frmInfo.TabCntrl.SelectedIndex = 5
             frmInfo.ShowDialog()
         End If
+        ' ShowDialog only hides the window when it closes, so it is released here.
+        frmInfo.Dispose()
 
     End Sub
     Private Sub btGrains_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGrains.Click

@@ -5,6 +5,7 @@
 Namespace CrystalReports.Engine
 
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
         Public ReadOnly Property ReportDefinition As New ReportDefinition
     End Class
 

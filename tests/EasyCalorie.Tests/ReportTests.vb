@@ -3,20 +3,19 @@ Imports CrystalDecisions.Windows.Forms
 
 Public Class ReportTests
 
-    ''' <summary>Presses Print on the report page, answers the licence question, and returns the
-    ''' report window's viewer as it was shown.</summary>
-    Private Function Print(ByVal main As Form, ByVal enterKey As DialogResult, ByVal said As List(Of String)) As CrystalReportViewer
-        Dim viewer As CrystalReportViewer = Nothing
+    ''' <summary>Presses Print on the report page, answers the licence question, and checks the
+    ''' report window's viewer while it is shown; the window is released once it closes.</summary>
+    Private Sub Print(ByVal main As Form, ByVal enterKey As DialogResult, ByVal said As List(Of String), ByVal check As Action(Of CrystalReportViewer))
         said.AddRange(Answering( _
             Function(f)
                 If f.Name <> "frmReport" Then Return If(f.Name = "frmSerial", DialogResult.Cancel, enterKey)
-                viewer = Find(Of CrystalReportViewer)(f, "rpvViewer")
+                check(Find(Of CrystalReportViewer)(f, "rpvViewer"))
                 Assert.False(f.MaximizeBox)
                 Return DialogResult.OK
             End Function, _
             Sub() Click(main, "btnPrint")))
-        Return viewer
-    End Function
+        Assert.Contains("frmReport", said)
+    End Sub
 
     Private Sub AssertTrialView(ByVal viewer As CrystalReportViewer)
         Assert.False(viewer.ShowExportButton)
@@ -30,9 +29,14 @@ Public Class ReportTests
         Using main As EasyCalorie.frmMain = OpenMain()
             ReachReport(main, 1, "180", "", 1, "80")
             Dim said As New List(Of String)
-            Dim viewer As CrystalReportViewer = Print(main, DialogResult.No, said)
+            Dim viewer As CrystalReportViewer = Nothing
+            Print(main, DialogResult.No, said, _
+                  Sub(v)
+                      viewer = v
+                      AssertTrialView(v)
+                      Assert.Contains("txtFullName: John Smith", Find(Of TextBox)(v, "txtReport").Lines)
+                  End Sub)
             Assert.Equal(New String() {"Some functions are disabled in trial version, Do you want to enter the license key?", "frmReport"}, said)
-            AssertTrialView(viewer)
             Dim fields As Dictionary(Of String, TextObject) = DirectCast(viewer.ReportSource, ReportDocument).ReportDefinition.ReportObjects
             Assert.Equal("John Smith", fields("txtFullName").Text)
             Assert.Equal("24.7 (Acceptable)", fields("txtBMI").Text)
@@ -42,7 +46,6 @@ Public Class ReportTests
             Assert.Equal(Trim(Find(Of ComboBox)(main, "valWorking").Text), fields("txtWorkingDesc").Text)
             Assert.Null(fields("txtTransport").Text)
             Assert.Null(fields("txtTransportDesc").Text)
-            Assert.Contains("txtFullName: John Smith", Find(Of TextBox)(viewer, "txtReport").Lines)
             Assert.True(Find(Of Button)(main, "btnPrint").Enabled)
         End Using
     End Sub
@@ -52,7 +55,7 @@ Public Class ReportTests
         Using main As EasyCalorie.frmMain = OpenMain()
             ReachReport(main, 1, "180", "", 1, "80")
             Dim said As New List(Of String)
-            AssertTrialView(Print(main, DialogResult.Yes, said))
+            Print(main, DialogResult.Yes, said, AddressOf AssertTrialView)
             Assert.Equal("frmSerial", said(1))
         End Using
     End Sub
