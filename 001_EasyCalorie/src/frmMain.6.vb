@@ -90,8 +90,8 @@ Partial Public Class frmMain
             Dim blnFirst As Boolean = Not blnLowering
             blnLowering = True
             sender.value = sender.value - sender.increment
-            blnLowering = Not blnFirst
             If blnFirst Then
+                blnLowering = False
                 MessageBox.Show("Total time can not be higher than 24 hours.", "Total time error", _
                     MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If

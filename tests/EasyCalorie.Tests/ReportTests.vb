@@ -5,17 +5,18 @@ Public Class ReportTests
 
     ''' <summary>Presses Print on the report page, answers the licence question, and checks the
     ''' report window's viewer while it is shown; the window is released once it closes.</summary>
-    Private Sub Print(ByVal main As Form, ByVal enterKey As DialogResult, ByVal said As List(Of String), ByVal check As Action(Of CrystalReportViewer))
-        said.AddRange(Answering( _
+    Private Function Print(ByVal main As Form, ByVal enterKey As DialogResult, ByVal check As Action(Of CrystalReportViewer)) As List(Of String)
+        Dim said As List(Of String) = Answering( _
             Function(f)
                 If f.Name <> "frmReport" Then Return If(f.Name = "frmSerial", DialogResult.Cancel, enterKey)
                 check(Find(Of CrystalReportViewer)(f, "rpvViewer"))
                 Assert.False(f.MaximizeBox)
                 Return DialogResult.OK
             End Function, _
-            Sub() Click(main, "btnPrint")))
+            Sub() Click(main, "btnPrint"))
         Assert.Contains("frmReport", said)
-    End Sub
+        Return said
+    End Function
 
     Private Sub AssertTrialView(ByVal viewer As CrystalReportViewer)
         Assert.False(viewer.ShowExportButton)
@@ -28,16 +29,14 @@ Public Class ReportTests
     Public Sub PrintFillsTheReportAndDecliningTheKeyGivesTheTrialView()
         Using main As EasyCalorie.frmMain = OpenMain()
             ReachReport(main, 1, "180", "", 1, "80")
-            Dim said As New List(Of String)
-            Dim viewer As CrystalReportViewer = Nothing
-            Print(main, DialogResult.No, said, _
+            Dim fields As Dictionary(Of String, TextObject) = Nothing
+            Dim said As List(Of String) = Print(main, DialogResult.No, _
                   Sub(v)
-                      viewer = v
+                      fields = DirectCast(v.ReportSource, ReportDocument).ReportDefinition.ReportObjects
                       AssertTrialView(v)
                       Assert.Contains("txtFullName: John Smith", Find(Of TextBox)(v, "txtReport").Lines)
                   End Sub)
             Assert.Equal(New String() {"Some functions are disabled in trial version, Do you want to enter the license key?", "frmReport"}, said)
-            Dim fields As Dictionary(Of String, TextObject) = DirectCast(viewer.ReportSource, ReportDocument).ReportDefinition.ReportObjects
             Assert.Equal("John Smith", fields("txtFullName").Text)
             Assert.Equal("24.7 (Acceptable)", fields("txtBMI").Text)
             Assert.Equal("Estimated daily energy requirement is " & fields("txtDEN").Text, Find(Of Label)(main, "lblDEN").Text)
@@ -54,9 +53,7 @@ Public Class ReportTests
     Public Sub ClosingTheLicenceDialogWithoutAKeyGivesTheTrialView()
         Using main As EasyCalorie.frmMain = OpenMain()
             ReachReport(main, 1, "180", "", 1, "80")
-            Dim said As New List(Of String)
-            Print(main, DialogResult.Yes, said, AddressOf AssertTrialView)
-            Assert.Equal("frmSerial", said(1))
+            Assert.Equal("frmSerial", Print(main, DialogResult.Yes, AddressOf AssertTrialView)(1))
         End Using
     End Sub
 
