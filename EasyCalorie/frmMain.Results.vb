@@ -11,39 +11,39 @@ Partial Public Class frmMain
     Private Sub subDisplayResults()
 
         'Calculate DEN
-        Dim sngSEE, sngWHR, sngBMI, sngDEN, sngBEE, sngHeight, sngActivity As Single
-        Dim sngWorkingAccepted As Single
-        Dim sngCarbCalories, sngFatCalories, sngProteinCalories, sngTotalCalories, sngTotalFoodCalories As Single
-        Dim sngProteinWeight, sngTotalFoodWeight As Single
-        ' i is the age in whole years: the difference of calendar years, less one while this
+        Dim sngSEE, sngPAL, sngBMI, sngDEN, sngBEE, sngHeight, sngActivity As Single
+        Dim sngDiscretionary As Single
+        Dim sngCarbCalories, sngCarbWeight, sngFatCalories, sngProteinCalories, sngFatWeight As Single
+        Dim sngProteinWeight As Single
+        ' intAge is the age in whole years: the difference of calendar years, less one while this
         ' year's birthday is still to come. It feeds the sex label, both BMR equations and the
         ' report.
-        Dim i As Integer
-        Dim sngWeightz As Single
+        Dim intAge As Integer
+        Dim sngWeight As Single
         Dim sngSleeping, sngEating, sngWorking, sngTransport, sngInactive, sngAA1, sngAA2, sngAA3, sngAA4 As Single
         Dim strSex, strBMI_Cat As String
         Dim strHeightUnits, strWeightUnits As String
 
         'Get the User's Age from the DEM DateOfBirth
-        i = Year(Today) - Year(valDateofBirth.Value)
-        If DateAdd(DateInterval.Year, i, valDateofBirth.Value.Date) > Today Then
-            i = i - 1
+        intAge = Year(Today) - Year(valDateofBirth.Value)
+        If DateAdd(DateInterval.Year, intAge, valDateofBirth.Value.Date) > Today Then
+            intAge = intAge - 1
         End If
 
         'Get the User's Sex from DEM Sex
-        If i > 18 And valMale.Checked = True Then
+        If intAge > 18 And valMale.Checked = True Then
             ' Above 18 the label is man or woman, and 18 or under it is boy or girl. If neither
             ' sex button is checked, strSex stays Nothing and the header shows nothing in its
             ' place.
             strSex = ("man")
         End If
-        If i <= 18 And valMale.Checked = True Then
+        If intAge <= 18 And valMale.Checked = True Then
             strSex = ("boy")
         End If
-        If i > 18 And valFemale.Checked = True Then
+        If intAge > 18 And valFemale.Checked = True Then
             strSex = ("woman")
         End If
-        If i <= 18 And valFemale.Checked = True Then
+        If intAge <= 18 And valFemale.Checked = True Then
             strSex = ("girl")
         End If
 
@@ -69,18 +69,18 @@ Partial Public Class frmMain
             ' down.
             strWeightUnits = valWeight.Text & " lbs."
             'Convert weight in pounds to Kgs.
-            sngWeightz = Val(valWeight.Text) * 0.45359237
+            sngWeight = Val(valWeight.Text) * 0.45359237
         End If
         If valWeightType.SelectedIndex = 1 Then
             strWeightUnits = valWeight.Text & " kgs."
-            sngWeightz = Val(valWeight.Text)
+            sngWeight = Val(valWeight.Text)
         End If
 
         'User Header Info
-        lblRepTxt1.Text = "You are a " & CStr(i) & " year old " & strSex & ", " & strHeightUnits & " tall, with a current weight of " & strWeightUnits
+        lblRepTxt1.Text = "You are a " & CStr(intAge) & " year old " & strSex & ", " & strHeightUnits & " tall, with a current weight of " & strWeightUnits
 
         'Find and display BMI
-        sngBMI = sngWeightz / (sngHeight / 100 * sngHeight / 100)
+        sngBMI = sngWeight / (sngHeight / 100 * sngHeight / 100)
         ' BMI is kg / m². Example: 68.04 kg at 177.8 cm gives 68.04 / 3.161 = 21.5. Single
         ' division by zero does not throw, so a zero height gives Infinity, which lands in the top
         ' band. Men's lower band ends at 20 and women's at 19. The bands meet without gaps, so any
@@ -123,14 +123,14 @@ Partial Public Class frmMain
         lblBMI.Text = "Your body mass index (BMI) is " & Format(sngBMI, "#,##0.0 ") & strBMI_Cat
 
         'Find Allocated Energy
-        sngSleeping = 0.9 * (Convert.ToDouble(valSleepingH.Value) + Convert.ToDouble((valSleepingM.Value / 60)))
+        sngSleeping = 0.9 * (valSleepingH.Value + (valSleepingM.Value / 60))
         ' Each activity's time is weighted: sleeping by 0.9, eating by 1.5, inactive time by 1,
         ' and the rest by the factor in their combo's SelectedValue. That value must convert to a
         ' number for the multiplications to work.
-        sngEating = 1.5 * (Convert.ToDouble(valEatingH.Value) + Convert.ToDouble((valEatingM.Value / 60)))
+        sngEating = 1.5 * (valEatingH.Value + (valEatingM.Value / 60))
         sngInactive = valInactiveH.Value + (valInactiveM.Value / 60)
         ' Only these weighted activities, and not sleeping, eating or inactive time, are summed
-        ' into sngWorkingAccepted, which picks the activity level below.
+        ' into sngDiscretionary, which picks the activity level below.
         sngWorking = valWorking.SelectedValue * (valWorkingH.Value + (valWorkingM.Value / 60))
         sngTransport = valTransport.SelectedValue * (valTransportH.Value + (valTransportM.Value / 60))
         sngAA1 = valAA1.SelectedValue * (valAA1H.Value + (valAA1M.Value / 60))
@@ -142,10 +142,10 @@ Partial Public Class frmMain
         sngActivity = sngSleeping + sngEating + sngInactive + sngWorking + sngTransport + sngAA1 + sngAA2 + sngAA3 + sngAA4
         ' Weighted hours times kilograms. Example: 30 × 68 kg = 2,040. This value is used only by
         ' the women's middle activity bands.
-        sngSEE = sngActivity * sngWeightz
+        sngSEE = sngActivity * sngWeight
 
         'Finding Discretionary Activity
-        sngWorkingAccepted = sngWorking + sngTransport + sngAA1 + sngAA2 + sngAA3 + sngAA4
+        sngDiscretionary = sngWorking + sngTransport + sngAA1 + sngAA2 + sngAA3 + sngAA4
 
         ' If neither sex button is checked, both branches are skipped. sngBEE and sngDEN then stay
         ' 0, and the food guide falls to its 1,000 level.
@@ -155,39 +155,39 @@ Partial Public Class frmMain
             ' Two BMR equations are averaged; the second is Mifflin–St Jeor. Both take kilograms,
             ' centimetres and years. Example for a 34-year-old man of 68 kg and 177.8 cm: 1,660.7
             ' and 1,626.3, which average to about 1,643 kcal.
-            sngBMRf = 66.5 + (13.75 * sngWeightz) + (5.003 * sngHeight) - (6.775 * i)
-            sngBMRi = 5 + (10 * sngWeightz) + (6.25 * sngHeight) - (5 * i)
+            sngBMRf = 66.5 + (13.75 * sngWeight) + (5.003 * sngHeight) - (6.775 * intAge)
+            sngBMRi = 5 + (10 * sngWeight) + (6.25 * sngHeight) - (5 * intAge)
             sngBEE = (sngBMRf + sngBMRi) / 2
 
             'Finding Physical Activity Level
-            If sngWorkingAccepted < 21.5 Then
+            If sngDiscretionary < 21.5 Then
                 ' Men's activity level by weighted activity hours: below 21.5 it is 1.2, up to 28
                 ' it is 1.375, up to 39 it is 1.55, up to 50 it is 1.725, and from 50 it is 1.9.
                 ' Each band includes its lower bound.
-                sngWHR = 1.2
+                sngPAL = 1.2
             End If
-            If sngWorkingAccepted >= 21.5 And sngWorkingAccepted < 28 Then
-                sngWHR = 1.375
+            If sngDiscretionary >= 21.5 And sngDiscretionary < 28 Then
+                sngPAL = 1.375
             End If
-            If sngWorkingAccepted >= 28 And sngWorkingAccepted < 39 Then
-                sngWHR = 1.55
+            If sngDiscretionary >= 28 And sngDiscretionary < 39 Then
+                sngPAL = 1.55
             End If
-            If sngWorkingAccepted >= 39 And sngWorkingAccepted < 50 Then
-                sngWHR = 1.725
+            If sngDiscretionary >= 39 And sngDiscretionary < 50 Then
+                sngPAL = 1.725
             End If
-            If sngWorkingAccepted >= 50 Then
-                sngWHR = 1.9
+            If sngDiscretionary >= 50 Then
+                sngPAL = 1.9
             End If
 
             'Estimating Daily Energy Requirements
-            If sngWHR < 1.375 Then
+            If sngPAL < 1.375 Then
                 ' At the lowest level, the need is simply level × BMR. Above it, level × BMR is
                 ' added to weighted activity × kg and the sum is scaled by 0.666. Example: 1.55 ×
                 ' 1,643 = 2,546.7, plus 30 × 68 = 2,040, gives 4,586.7 × 0.666 ≈ 3,055 kcal.
-                sngDEN = sngWHR * sngBEE
+                sngDEN = sngPAL * sngBEE
             End If
-            If sngWHR >= 1.375 Then
-                sngDEN = ((sngWHR * sngBEE) + sngWorkingAccepted * sngWeightz) * 0.666
+            If sngPAL >= 1.375 Then
+                sngDEN = ((sngPAL * sngBEE) + sngDiscretionary * sngWeight) * 0.666
             End If
         End If
 
@@ -195,41 +195,41 @@ Partial Public Class frmMain
             'Finding Females' Basal Metabolic Rate
             Dim sngBMRf, sngBMRi As Single
             ' The same two-equation average as for men, with the women's constants.
-            sngBMRf = 655.1 + (9.563 * sngWeightz) + (1.85 * sngHeight) - (4.676 * i)
-            sngBMRi = -161 + (10 * sngWeightz) + (6.25 * sngHeight) - (5 * i)
+            sngBMRf = 655.1 + (9.563 * sngWeight) + (1.85 * sngHeight) - (4.676 * intAge)
+            sngBMRi = -161 + (10 * sngWeight) + (6.25 * sngHeight) - (5 * intAge)
             sngBEE = (sngBMRf + sngBMRi) / 2
 
             'Finding Physical Activity Level
-            If sngWorkingAccepted < 16.75 Then
+            If sngDiscretionary < 16.75 Then
                 ' Women's bands are lower than men's: below 16.75, up to 23.25, up to 34.25, up to
                 ' 39, and from 39.
-                sngWHR = 1.2
+                sngPAL = 1.2
             End If
-            If sngWorkingAccepted >= 16.75 And sngWorkingAccepted < 23.25 Then
-                sngWHR = 1.375
+            If sngDiscretionary >= 16.75 And sngDiscretionary < 23.25 Then
+                sngPAL = 1.375
             End If
-            If sngWorkingAccepted >= 23.25 And sngWorkingAccepted < 34.25 Then
-                sngWHR = 1.55
+            If sngDiscretionary >= 23.25 And sngDiscretionary < 34.25 Then
+                sngPAL = 1.55
             End If
-            If sngWorkingAccepted >= 34.25 And sngWorkingAccepted < 39 Then
-                sngWHR = 1.725
+            If sngDiscretionary >= 34.25 And sngDiscretionary < 39 Then
+                sngPAL = 1.725
             End If
-            If sngWorkingAccepted >= 39 Then
-                sngWHR = 1.9
+            If sngDiscretionary >= 39 Then
+                sngPAL = 1.9
             End If
 
             'Estimating Daily Energy Requirements
-            If sngWHR < 1.375 Then
+            If sngPAL < 1.375 Then
                 ' Women use three rules. At 1.2 the need is level × BMR. At 1.375 and 1.55 it is
                 ' the mean of level × BMR and sngSEE, which also counts sleeping, eating and
                 ' inactive time. At 1.725 and above it follows the same 0.666 form as for men.
-                sngDEN = sngWHR * sngBEE
+                sngDEN = sngPAL * sngBEE
             End If
-            If sngWHR >= 1.375 And sngWHR < 1.725 Then
-                sngDEN = ((sngWHR * sngBEE) + sngSEE) * 0.5
+            If sngPAL >= 1.375 And sngPAL < 1.725 Then
+                sngDEN = ((sngPAL * sngBEE) + sngSEE) * 0.5
             End If
-            If sngWHR >= 1.725 Then
-                sngDEN = ((sngWHR * sngBEE) + sngWorkingAccepted * sngWeightz) * 0.666
+            If sngPAL >= 1.725 Then
+                sngDEN = ((sngPAL * sngBEE) + sngDiscretionary * sngWeight) * 0.666
             End If
         End If
 
@@ -238,41 +238,35 @@ Partial Public Class frmMain
         'Calculation of number of Kcal allocated to Carbohydrate, Fat and Protein
         sngCarbCalories = sngDEN * (55 / 100)
         ' The energy need is split 55 % carbohydrate, 30 % fat and 15 % protein, at 4, 9 and 4
-        ' kcal per gram. The names do not match the contents: sngFatCalories holds carbohydrate
-        ' grams, sngProteinCalories holds fat kcal, sngTotalFoodCalories holds fat grams,
-        ' sngTotalCalories holds protein kcal, and sngProteinWeight holds protein grams. Example
-        ' for 2,000 kcal: 1,100 kcal / 275 g, 600 kcal / 66.7 g, and 300 kcal / 75 g.
-        sngFatCalories = sngCarbCalories / 4
-        sngProteinCalories = sngDEN * (30 / 100)
-        sngTotalFoodCalories = sngProteinCalories / 9
-        sngTotalCalories = sngDEN * (15 / 100)
-        sngProteinWeight = sngTotalCalories / 4
+        ' kcal per gram. Example for 2,000 kcal: 1,100 kcal / 275 g, 600 kcal / 66.7 g, and 300 kcal / 75 g.
+        sngCarbWeight = sngCarbCalories / 4
+        sngFatCalories = sngDEN * (30 / 100)
+        sngFatWeight = sngFatCalories / 9
+        sngProteinCalories = sngDEN * (15 / 100)
+        sngProteinWeight = sngProteinCalories / 4
         ' For pound users the three gram values are divided by 28.349523125 grams per ounce, so
         ' they hold ounces from here on. Example: 275 g becomes 9.7 oz. The "#,###" format shows
         ' whole numbers only.
         If valWeightType.SelectedIndex = 0 Then
-            sngFatCalories = sngFatCalories / 28.349523125
-            sngTotalFoodCalories = sngTotalFoodCalories / 28.349523125
+            sngCarbWeight = sngCarbWeight / 28.349523125
+            sngFatWeight = sngFatWeight / 28.349523125
             sngProteinWeight = sngProteinWeight / 28.349523125
-            lblCarb.Text = Format(sngCarbCalories, "#,### Kcal") & " from " & Format(sngFatCalories, "#,### ounces") & " carbohydrate"
-            lblFat.Text = Format(sngProteinCalories, "#,### Kcal") & " from " & Format(sngTotalFoodCalories, "#,### ounces") & " fat"
-            lblProtein.Text = Format(sngTotalCalories, "#,### Kcal") & " from " & Format(sngProteinWeight, "#,### ounces") & " protein"
+            lblCarb.Text = Format(sngCarbCalories, "#,### Kcal") & " from " & Format(sngCarbWeight, "#,### ounces") & " carbohydrate"
+            lblFat.Text = Format(sngFatCalories, "#,### Kcal") & " from " & Format(sngFatWeight, "#,### ounces") & " fat"
+            lblProtein.Text = Format(sngProteinCalories, "#,### Kcal") & " from " & Format(sngProteinWeight, "#,### ounces") & " protein"
         Else
-            lblCarb.Text = Format(sngCarbCalories, "#,### Kcal") & " from " & Format(sngFatCalories, "#,### gr") & " carbohydrate"
-            lblFat.Text = Format(sngProteinCalories, "#,### Kcal") & " from " & Format(sngTotalFoodCalories, "#,### gr") & " fat"
-            lblProtein.Text = Format(sngTotalCalories, "#,### Kcal") & " from " & Format(sngProteinWeight, "#,### gr") & " protein"
+            lblCarb.Text = Format(sngCarbCalories, "#,### Kcal") & " from " & Format(sngCarbWeight, "#,### gr") & " carbohydrate"
+            lblFat.Text = Format(sngFatCalories, "#,### Kcal") & " from " & Format(sngFatWeight, "#,### gr") & " fat"
+            lblProtein.Text = Format(sngProteinCalories, "#,### Kcal") & " from " & Format(sngProteinWeight, "#,### gr") & " protein"
         End If
 
-        'Total Caries Input Counters
-        sngTotalFoodWeight = sngFatCalories + sngProteinWeight + sngTotalFoodCalories
-
         'Food Guidance Multidimensional array
-        Dim sngGGuide(6, 11), sngDGGuide(6, 11), sngEandE As Single
+        Dim sngGGuide(6, 11), sngDGGuide(6, 11), sngCalorieLevel As Single
 
         ' The energy need is rounded down to a multiple of 100, with a floor of 1,000. Example:
         ' 2,345 gives 2,300, and 850 gives 1,000. Because of the floor, the first band is reached
         ' only at exactly 1,000.
-        If sngDEN < 1000 Then sngEandE = 1000 Else sngEandE = 100 * Int(sngDEN / 100)
+        If sngDEN < 1000 Then sngCalorieLevel = 1000 Else sngCalorieLevel = 100 * Int(sngDEN / 100)
 
         ' Each table is 7 rows by 12 columns, since VB array bounds are inclusive. Row 0 lists
         ' each column's calorie level, from 1,000 to 3,200 in steps of 200. It is never read: the
@@ -501,7 +495,7 @@ Partial Public Class frmMain
         ' Each band takes values above the previous level up to and including its own, and shows
         ' that column. Example: 2,300 falls in the band above 2,200 and up to 2,400, so column 7
         ' is shown.
-        If sngEandE > 0 And sngEandE <= 1000 Then
+        If sngCalorieLevel > 0 And sngCalorieLevel <= 1000 Then
 
             lblFruits.Text = Format(sngGGuide(1, 0), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 0), "#,##0.0 cups")
@@ -522,7 +516,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 1000 And sngEandE <= 1200 Then
+        If sngCalorieLevel > 1000 And sngCalorieLevel <= 1200 Then
 
             lblFruits.Text = Format(sngGGuide(1, 1), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 1), "#,##0.0 cups")
@@ -541,7 +535,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 1200 And sngEandE <= 1400 Then
+        If sngCalorieLevel > 1200 And sngCalorieLevel <= 1400 Then
 
             lblFruits.Text = Format(sngGGuide(1, 2), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 2), "#,##0.0 cups")
@@ -560,7 +554,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 1400 And sngEandE <= 1600 Then
+        If sngCalorieLevel > 1400 And sngCalorieLevel <= 1600 Then
 
             lblFruits.Text = Format(sngGGuide(1, 3), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 3), "#,##0.0 cups")
@@ -579,7 +573,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 1600 And sngEandE <= 1800 Then
+        If sngCalorieLevel > 1600 And sngCalorieLevel <= 1800 Then
 
             lblFruits.Text = Format(sngGGuide(1, 4), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 4), "#,##0.0 cups")
@@ -599,7 +593,7 @@ Partial Public Class frmMain
         End If
 
 
-        If sngEandE > 1800 And sngEandE <= 2000 Then
+        If sngCalorieLevel > 1800 And sngCalorieLevel <= 2000 Then
 
             lblFruits.Text = Format(sngGGuide(1, 5), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 5), "#,##0.0 cups")
@@ -618,7 +612,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 2000 And sngEandE <= 2200 Then
+        If sngCalorieLevel > 2000 And sngCalorieLevel <= 2200 Then
 
             lblFruits.Text = Format(sngGGuide(1, 6), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 6), "#,##0.0 cups")
@@ -637,7 +631,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 2200 And sngEandE <= 2400 Then
+        If sngCalorieLevel > 2200 And sngCalorieLevel <= 2400 Then
 
             lblFruits.Text = Format(sngGGuide(1, 7), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 7), "#,##0.0 cups")
@@ -656,7 +650,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 2400 And sngEandE <= 2600 Then
+        If sngCalorieLevel > 2400 And sngCalorieLevel <= 2600 Then
 
             lblFruits.Text = Format(sngGGuide(1, 8), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 8), "#,##0.0 cups")
@@ -675,7 +669,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 2600 And sngEandE <= 2800 Then
+        If sngCalorieLevel > 2600 And sngCalorieLevel <= 2800 Then
 
             lblFruits.Text = Format(sngGGuide(1, 9), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 9), "#,##0.0 cups")
@@ -694,7 +688,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 2800 And sngEandE <= 3000 Then
+        If sngCalorieLevel > 2800 And sngCalorieLevel <= 3000 Then
 
             lblFruits.Text = Format(sngGGuide(1, 10), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 10), "#,##0.0 cups")
@@ -713,7 +707,7 @@ Partial Public Class frmMain
 
         End If
 
-        If sngEandE > 3000 And sngEandE <= 3200 Then
+        If sngCalorieLevel > 3000 And sngCalorieLevel <= 3200 Then
 
             lblFruits.Text = Format(sngGGuide(1, 11), "#,##0.0 cups")
             lblVegetables.Text = Format(sngGGuide(2, 11), "#,##0.0 cups")
@@ -734,26 +728,26 @@ Partial Public Class frmMain
 
         ' Above 3,200 the top column is scaled in proportion. Example: 3,600 is 1.125 times 3,200,
         ' so 2.5 cups of fruit shows as 2.8 and 10 oz of grains shows as 11.3.
-        If sngEandE > 3200 Then
-            lblFruits.Text = Format((sngGGuide(1, 11) * sngEandE / 3200), "#,##0.0 cups")
-            lblVegetables.Text = Format((sngGGuide(2, 11) * sngEandE / 3200), "#,##0.0 cups")
+        If sngCalorieLevel > 3200 Then
+            lblFruits.Text = Format((sngGGuide(1, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
+            lblVegetables.Text = Format((sngGGuide(2, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
             If valWeightType.SelectedIndex = 0 Then
-                lblGrains.Text = Format((sngGGuide(3, 11) * sngEandE / 3200), "#,##0.0 ounces")
+                lblGrains.Text = Format((sngGGuide(3, 11) * sngCalorieLevel / 3200), "#,##0.0 ounces")
             Else
-                lblGrains.Text = Format(((sngGGuide(3, 11) * 28.349523125) * sngEandE / 3200), "#,##0.0 gr")
+                lblGrains.Text = Format(((sngGGuide(3, 11) * 28.349523125) * sngCalorieLevel / 3200), "#,##0.0 gr")
             End If
             If valWeightType.SelectedIndex = 0 Then
-                lblMeatAndBeans.Text = Format((sngGGuide(4, 11) * sngEandE / 3200), "#,##0.0 ounces")
+                lblMeatAndBeans.Text = Format((sngGGuide(4, 11) * sngCalorieLevel / 3200), "#,##0.0 ounces")
             Else
-                lblMeatAndBeans.Text = Format(((sngGGuide(4, 11) * 28.349523125) * sngEandE / 3200), "#,##0.0 gr")
+                lblMeatAndBeans.Text = Format(((sngGGuide(4, 11) * 28.349523125) * sngCalorieLevel / 3200), "#,##0.0 gr")
             End If
-            lblMilk.Text = Format((sngGGuide(5, 11) * sngEandE / 3200), "#,##0.0 cups")
-            lblOil.Text = Format((sngGGuide(6, 11) * sngEandE / 3200), "#,##0.0 teaspoons")
+            lblMilk.Text = Format((sngGGuide(5, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
+            lblOil.Text = Format((sngGGuide(6, 11) * sngCalorieLevel / 3200), "#,##0.0 teaspoons")
         End If
 
         'daily_food_consumption_guidance
 
-        If sngEandE > 0 And sngEandE <= 1000 Then
+        If sngCalorieLevel > 0 And sngCalorieLevel <= 1000 Then
 
             ' The vegetable subgroups use the same bands and the same scaling above 3,200, reading
             ' rows 1 to 5 of sngDGGuide.
@@ -766,7 +760,7 @@ Partial Public Class frmMain
         End If
 
 
-        If sngEandE > 1000 And sngEandE <= 1200 Then
+        If sngCalorieLevel > 1000 And sngCalorieLevel <= 1200 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 1), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 1), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 1), "#,##0.0 cups")
@@ -774,7 +768,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 1), "#,##0.0 cups")
         End If
 
-        If sngEandE > 1200 And sngEandE <= 1400 Then
+        If sngCalorieLevel > 1200 And sngCalorieLevel <= 1400 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 2), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 2), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 2), "#,##0.0 cups")
@@ -782,7 +776,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 2), "#,##0.0 cups")
         End If
 
-        If sngEandE > 1400 And sngEandE <= 1600 Then
+        If sngCalorieLevel > 1400 And sngCalorieLevel <= 1600 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 3), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 3), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 3), "#,##0.0 cups")
@@ -790,7 +784,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 3), "#,##0.0 cups")
         End If
 
-        If sngEandE > 1600 And sngEandE <= 1800 Then
+        If sngCalorieLevel > 1600 And sngCalorieLevel <= 1800 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 4), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 4), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 4), "#,##0.0 cups")
@@ -798,7 +792,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 4), "#,##0.0 cups")
         End If
 
-        If sngEandE > 1800 And sngEandE <= 2000 Then
+        If sngCalorieLevel > 1800 And sngCalorieLevel <= 2000 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 5), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 5), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 5), "#,##0.0 cups")
@@ -806,7 +800,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 5), "#,##0.0 cups")
         End If
 
-        If sngEandE > 2000 And sngEandE <= 2200 Then
+        If sngCalorieLevel > 2000 And sngCalorieLevel <= 2200 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 6), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 6), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 6), "#,##0.0 cups")
@@ -814,7 +808,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 6), "#,##0.0 cups")
         End If
 
-        If sngEandE > 2200 And sngEandE <= 2400 Then
+        If sngCalorieLevel > 2200 And sngCalorieLevel <= 2400 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 7), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 7), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 7), "#,##0.0 cups")
@@ -822,7 +816,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 7), "#,##0.0 cups")
         End If
 
-        If sngEandE > 2400 And sngEandE <= 2600 Then
+        If sngCalorieLevel > 2400 And sngCalorieLevel <= 2600 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 8), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 8), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 8), "#,##0.0 cups")
@@ -830,7 +824,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 8), "#,##0.0 cups")
         End If
 
-        If sngEandE > 2600 And sngEandE <= 2800 Then
+        If sngCalorieLevel > 2600 And sngCalorieLevel <= 2800 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 9), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 9), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 9), "#,##0.0 cups")
@@ -838,7 +832,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 9), "#,##0.0 cups")
         End If
 
-        If sngEandE > 2800 And sngEandE <= 3000 Then
+        If sngCalorieLevel > 2800 And sngCalorieLevel <= 3000 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 10), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 10), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 10), "#,##0.0 cups")
@@ -846,7 +840,7 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 10), "#,##0.0 cups")
         End If
 
-        If sngEandE > 3000 And sngEandE <= 3200 Then
+        If sngCalorieLevel > 3000 And sngCalorieLevel <= 3200 Then
             lblDarkgreenVeg.Text = Format(sngDGGuide(1, 11), "#,##0.0 cups")
             lblOrangeVeg.Text = Format(sngDGGuide(2, 11), "#,##0.0 cups")
             lblLegumes.Text = Format(sngDGGuide(3, 11), "#,##0.0 cups")
@@ -854,12 +848,12 @@ Partial Public Class frmMain
             lblOtherVeg.Text = Format(sngDGGuide(5, 11), "#,##0.0 cups")
         End If
 
-        If sngEandE > 3200 Then
-            lblDarkgreenVeg.Text = Format((sngDGGuide(1, 11) * sngEandE / 3200), "#,##0.0 cups")
-            lblOrangeVeg.Text = Format((sngDGGuide(2, 11) * sngEandE / 3200), "#,##0.0 cups")
-            lblLegumes.Text = Format((sngDGGuide(3, 11) * sngEandE / 3200), "#,##0.0 cups")
-            lblStarchyVeg.Text = Format((sngDGGuide(4, 11) * sngEandE / 3200), "#,##0.0 cups")
-            lblOtherVeg.Text = Format((sngDGGuide(5, 11) * sngEandE / 3200), "#,##0.0 cups")
+        If sngCalorieLevel > 3200 Then
+            lblDarkgreenVeg.Text = Format((sngDGGuide(1, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
+            lblOrangeVeg.Text = Format((sngDGGuide(2, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
+            lblLegumes.Text = Format((sngDGGuide(3, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
+            lblStarchyVeg.Text = Format((sngDGGuide(4, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
+            lblOtherVeg.Text = Format((sngDGGuide(5, 11) * sngCalorieLevel / 3200), "#,##0.0 cups")
 
         End If
 
@@ -898,7 +892,7 @@ Partial Public Class frmMain
             'Get the User's AGE
             oField = cryReport.ReportDefinition.ReportObjects("txtAge")
             ' Str puts a leading space before non-negative numbers, and Trim removes it.
-            oField.Text = Trim(Str(i))
+            oField.Text = Trim(Str(intAge))
 
             'Height and Weight
             oField = cryReport.ReportDefinition.ReportObjects("txtHeight")
