@@ -241,9 +241,8 @@ Partial Public Class frmMain
     ''' cannot be chosen. Index 0 is exempt and is also where a rejected choice is reset to.
     ''' </summary>
     Private Sub myDropDownListLeave(ByVal sender As Object)
-        ' Both sides are turned into text, so SelectedValue is compared as a string whatever type
-        ' it holds.
-        If (sender.SelectedIndex > 0 And Convert.ToString(sender.SelectedValue) = Convert.ToString(99)) Then
+        ' SelectedValue is turned into text, so it is compared as a string whatever type it holds.
+        If (sender.SelectedIndex > 0 And Convert.ToString(sender.SelectedValue) = "99") Then
             MessageBox.Show("Please do not select the grup titles.", "Selection error", MessageBoxButtons.OK, _
                                MessageBoxIcon.Exclamation)
             sender.SelectedIndex = 0
@@ -379,9 +378,5 @@ Partial Public Class frmMain
             Application.Exit()
         End If
     End Sub
-
-#Region " Windows Form Designer generated code "
-
-#End Region
 
 End Class

@@ -4,11 +4,6 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-
 #Region " Event Code Section (Custom Controls) "
     ' -------------------------------------------------------------------
 
