@@ -61,7 +61,6 @@ Partial Public Class frmMain
 #Region " Form/Control Load Code Section "
     ' -------------------------------------------------------------------
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim reg As New frmSerial
         If RegKey.isRegisteredSerialOk = True Then
             Me.Text = "Easy Calorie V.1.0"
         Else
